@@ -61,7 +61,7 @@ Partial Class ConfigReporteAsfi
         'ServiciosListaBindingSource
         '
         Me.ServiciosListaBindingSource.DataMember = "serviciosLista"
-        Me.ServiciosListaBindingSource.DataSource = Me.DsreportesBindingSource
+        Me.ServiciosListaBindingSource.DataSource = Me.Ds_reportes
         '
         'DsreportesBindingSource
         '
