@@ -3,15 +3,15 @@ Imports System.Data.SqlClient
 ' Puts the rows that each test needs into the database, through the SQL Server stand-in.
 Module BaseDeDatos
 
-    Public Function Ejecutar(sql As String, ParamArray valores() As Object) As Object
+    Public Sub Ejecutar(sql As String, ParamArray valores() As Object)
         Using conexion As New SqlConnection(FilaVirtual_Reportes.My.MySettings.Default.colavirtualConnectionString), comando As New SqlCommand(sql, conexion)
             For i = 0 To valores.Length - 1
                 comando.Parameters.AddWithValue("@p" & i, If(valores(i), DBNull.Value))
             Next
             conexion.Open()
-            Return comando.ExecuteScalar()
+            comando.ExecuteNonQuery()
         End Using
-    End Function
+    End Sub
 
     Public Sub Vaciar()
         Ejecutar("DELETE FROM serviciosRep; DELETE FROM servicios; DELETE FROM tickets; DELETE FROM personas; DELETE FROM puestos")
