@@ -187,18 +187,13 @@ Module Program
 
     Private Function Convertir(valor As Object, estilo As Long) As Object
         If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return Nothing
-        Dim dias = ADias(valor)
+        Dim dias = Convert.ToDouble(valor)
         Dim tercios = CLng(Math.Round((dias - Math.Floor(dias)) * 86400 * 300))
         Select Case estilo
             Case 3 : Return Origen.AddDays(Math.Floor(dias)).ToString("dd/MM/yy")
             Case 8 : Return New TimeSpan(0, 0, CInt(tercios \ 300)).ToString("hh\:mm\:ss")
             Case Else : Throw New NotSupportedException("CONVERT style " & estilo)
         End Select
-    End Function
-
-    Private Function ADias(valor As Object) As Double
-        If TypeOf valor Is String Then Return (Date.Parse(CStr(valor), Globalization.CultureInfo.InvariantCulture) - Origen).TotalDays
-        Return Convert.ToDouble(valor)
     End Function
 
     Private Sub Ejecutar(db As SqliteConnection, sql As String, valores As List(Of SqliteParameter), w As BinaryWriter, rpc As Boolean)
@@ -249,8 +244,6 @@ Module Program
     Private Enum Tipo
         Texto
         Entero
-        Largo
-        Real
         Fecha
     End Enum
 
@@ -267,9 +260,7 @@ Module Program
         End While
         Dim tipos = declarados.Select(Function(d) If(d Is Nothing, Tipo.Texto,
             If(d.Contains("DATE"), Tipo.Fecha,
-            If(d = "INT", Tipo.Entero,
-            If(d.Contains("INT"), Tipo.Largo,
-            If(d = "REAL" OrElse d = "FLOAT", Tipo.Real, Tipo.Texto)))))).ToArray()
+            If(d.Contains("INT"), Tipo.Entero, Tipo.Texto)))).ToArray()
         w.Write(CByte(&H81))
         w.Write(CUShort(tipos.Length))
         For i = 0 To tipos.Length - 1
@@ -281,8 +272,6 @@ Module Program
                     w.Write(CUShort(8000))
                     w.Write(Collation)
                 Case Tipo.Entero : w.Write(New Byte() {&H26, 4})
-                Case Tipo.Largo : w.Write(New Byte() {&H26, 8})
-                Case Tipo.Real : w.Write(New Byte() {&H6D, 8})
                 Case Tipo.Fecha : w.Write(New Byte() {&H6F, 8})
             End Select
             BVarChar(w, lector.GetName(i))
@@ -303,14 +292,8 @@ Module Program
                     Case Tipo.Entero
                         w.Write(CByte(4))
                         w.Write(Convert.ToInt32(v))
-                    Case Tipo.Largo
-                        w.Write(CByte(8))
-                        w.Write(Convert.ToInt64(v))
-                    Case Tipo.Real
-                        w.Write(CByte(8))
-                        w.Write(Convert.ToDouble(v))
                     Case Tipo.Fecha
-                        Dim dias = ADias(v)
+                        Dim dias = Convert.ToDouble(v)
                         w.Write(CByte(8))
                         w.Write(CInt(Math.Floor(dias)))
                         w.Write(CUInt(Math.Round((dias - Math.Floor(dias)) * 86400 * 300)))
