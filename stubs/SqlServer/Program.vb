@@ -162,7 +162,7 @@ Module Program
                 r.ReadBytes(5)
                 Dim largo = r.ReadUInt16()
                 If largo = &HFFFF Then Return DBNull.Value
-                Return If(tipo = &HE7, Encoding.Unicode, Encoding.Latin1).GetString(r.ReadBytes(largo))
+                Return If(tipo = &HE7, Encoding.Unicode, CodePagesEncodingProvider.Instance.GetEncoding(1252)).GetString(r.ReadBytes(largo))
             Case &H26, &H68, &H6F ' INTN, BITN, DATETIMN
                 r.ReadByte()
                 Select Case r.ReadByte()
@@ -190,7 +190,7 @@ Module Program
         Dim dias = Convert.ToDouble(valor)
         Dim tercios = CLng(Math.Round((dias - Math.Floor(dias)) * 86400 * 300))
         Select Case estilo
-            Case 3 : Return Origen.AddDays(Math.Floor(dias)).ToString("dd/MM/yy")
+            Case 3 : Return Origen.AddDays(Math.Floor(dias)).ToString("dd/MM/yy", Globalization.CultureInfo.InvariantCulture)
             Case 8 : Return New TimeSpan(0, 0, CInt(tercios \ 300)).ToString("hh\:mm\:ss")
             Case Else : Throw New NotSupportedException("CONVERT style " & estilo)
         End Select

@@ -8,7 +8,7 @@ Public Class VentanaTests
     <SetUp>
     Public Sub Preparar()
         Vaciar()
-        Servicios("CAJ", "PLA", "CRE")
+        Servicios("CAJ", "PLA", "CRE–1")
         Ejecutar("INSERT INTO serviciosRep (id) VALUES ('PLA')")
         ventana = New ConfigReporteAsfi()
         ventana.Show()
@@ -34,18 +34,22 @@ Public Class VentanaTests
     <Test>
     Public Sub AlAbrirMuestraLosServiciosYLosIncluidos()
         Assert.That(ventana.Text, [Is].EqualTo("Configurar Reporte ASFI"))
-        Assert.That(Ids(ventana.ListaServicios), [Is].EquivalentTo({"CAJ", "PLA", "CRE"}))
+        Assert.That(Ids(ventana.ListaServicios), [Is].EquivalentTo({"CAJ", "PLA", "CRE–1"}))
         Assert.That(Ids(ventana.ListaSeleccionados), [Is].EqualTo({"PLA"}))
         Assert.That(ventana.ListaSeleccionados.Text, [Is].EqualTo("Servicio PLA"))
     End Sub
 
     <Test>
     Public Sub AgregarGuardaElServicioYLoMuestraALaDerecha()
-        ventana.ListaServicios.SelectedValue = "CRE"
+        ventana.ListaServicios.SelectedValue = "CRE–1"
         ventana.C1Button1.PerformClick()
-        Assert.That(IdsIncluidos(), [Is].EqualTo({"CRE", "PLA"}))
-        Assert.That(Ids(ventana.ListaSeleccionados), [Is].EquivalentTo({"CRE", "PLA"}))
-        Assert.That(Ids(ventana.ListaServicios), [Is].EquivalentTo({"CAJ", "PLA", "CRE"}))
+        Assert.That(IdsIncluidos(), [Is].EqualTo({"CRE–1", "PLA"}))
+        Assert.That(Ids(ventana.ListaSeleccionados), [Is].EquivalentTo({"CRE–1", "PLA"}))
+        Assert.That(Ids(ventana.ListaServicios), [Is].EquivalentTo({"CAJ", "PLA", "CRE–1"}))
+
+        ventana.ListaServicios.SelectedIndex = -1
+        ventana.C1Button1.PerformClick()
+        Assert.That(IdsIncluidos(), [Is].EqualTo({"CRE–1", "PLA"}))
     End Sub
 
     <Test>
@@ -57,14 +61,14 @@ Public Class VentanaTests
 
         ventana.C1Button2.PerformClick()
         Assert.That(IdsIncluidos(), [Is].Empty)
-        Assert.That(Ids(ventana.ListaServicios), [Is].EquivalentTo({"CAJ", "PLA", "CRE"}))
+        Assert.That(Ids(ventana.ListaServicios), [Is].EquivalentTo({"CAJ", "PLA", "CRE–1"}))
     End Sub
 
     <Test>
-    Public Sub AgregarUnServicioYaIncluidoDevuelveElErrorDeLaBase()
+    Public Sub AgregarUnServicioYaIncluidoNoLoRepite()
         Dim consultas As New QueriesTableAdapter()
         Assert.That(consultas.InsertServicioRepASFI("CAJ"), [Is].EqualTo(1))
-        Assert.Throws(Of SqlException)(Sub() consultas.InsertServicioRepASFI("CAJ"))
+        Assert.That(consultas.InsertServicioRepASFI("CAJ"), [Is].EqualTo(0))
         Assert.That(consultas.DeleteServicioRepASFI("CAJ"), [Is].EqualTo(1))
         Assert.That(consultas.DeleteServicioRepASFI("CAJ"), [Is].EqualTo(0))
         Assert.That(IdsIncluidos(), [Is].EqualTo({"PLA"}))
